@@ -1,0 +1,71 @@
+Imports DocsServer_API
+Imports DocsServer_API.API.Common
+
+
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+Imports System.Web
+
+
+Public Class _Default
+    Inherits System.Web.UI.Page
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreLoad
+
+        Dim strFields = HttpUtility.UrlDecode(Me.ClientQueryString)
+        Dim fields = strFields.Split("/")
+        If fields.Length < 1 Then Exit Sub
+        If IsPostBack Then Exit Sub
+        If String.IsNullOrEmpty(fields(0)) Then Exit Sub
+        Dim lastPart = fields.Last.Split("&")
+
+        Dim firstPart = lastPart.First
+
+        Dim firstQuery = firstPart.ToLower.Split("?")
+
+        Dim cabinet = API.service_Cabinet_Get(2)
+        Dim vals(cabinet.Fields.Length - 1) As String
+        Dim sName = ""
+        For Each Part In lastPart
+            Dim current = New With {.pair = Part.Split("=")}
+
+
+            If Not String.IsNullOrEmpty(sName) Then
+
+
+                sName += "_"
+
+            End If
+
+            For Each fld In cabinet.Fields.Where(Function(x) x.Description.ToLower() = current.pair(0).ToLower)
+                vals(fld.FieldIndex) = current.pair(1)
+                sName += current.pair(1)
+            Next
+
+
+        Next
+        Dim fileBase64 = API.service_IndexAsPdf_Get(cabinet.Id, vals, False)
+
+
+        Dim sdate = String.Format("{0:yyyyMMddhhmmss}.PDF", Now())
+
+        Me.ContentType = "application/pdf"
+
+        Dim absUrl = Request.Url.ToString().Replace(Request.RawUrl, "")
+
+        If Not fileBase64 Is Nothing Then
+            Dim fileinbytes As Byte() = Convert.FromBase64String(fileBase64)
+
+            Response.ClearContent()
+            Response.Clear()
+            Response.ContentType = Me.ContentType
+
+            Response.AddHeader("Content-Disposition", "inline; filename=" + sName)
+            Response.AddHeader("Content-Length", fileinbytes.Length.ToString())
+            Response.BinaryWrite(fileinbytes)
+
+            Response.End()
+        End If
+
+    End Sub
+End Class
