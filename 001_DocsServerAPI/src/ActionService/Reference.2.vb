@@ -110,7 +110,7 @@ Namespace ActionService
         ''' The image is serialized into the request, so large images make the message large.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IActionService/CalculateHash", ReplyAction:="http://tempuri.org/IActionService/CalculateHashResponse")>  _
-        Function CalculateHash(ByVal curImage As System.Drawing.Image) As String
+        Function CalculateHash(ByVal curImage As Image) As String
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IActionService/EmailDocument", ReplyAction:="http://tempuri.org/IActionService/EmailDocumentResponse")>  _
         Function EmailDocument(ByVal ProjectID As Integer, ByVal IndexIDs() As Integer, ByVal retAddress As String, ByVal displayname As String, ByVal ToAddresses As String, ByVal Subject As String, ByVal Body As String, ByVal MachineName As String, ByVal Owner As String) As Integer
