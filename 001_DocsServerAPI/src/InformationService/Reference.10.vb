@@ -55,12 +55,10 @@ Namespace InformationService
         Copy = 5
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        Print = 6
+        Export = 6
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        Email = 7
+        Print = 7
         
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        Export = 8
     End Enum
 End Namespace
