@@ -72,9 +72,10 @@ namespace Logger_VS2010
 					string aPrologue = mFormatter.GetPrologue();
 					string aEpilogue = mFormatter.GetEpilogue();
 					
-					// Each entry is appended on its own. The prologue and epilogue are fetched but
-					// never written, so the file holds bare <Entry> elements with no root element.
-					My.MyProject.Computer.FileSystem.WriteAllText(this.OutputPathname, mFormatter.FormatEntry(entry), true);
+					// A new file starts as prologue and epilogue; each entry goes in before the
+					// epilogue, so the file stays one document (one XML root).
+					string aText = System.IO.File.Exists(this.OutputPathname) ? My.MyProject.Computer.FileSystem.ReadAllText(this.OutputPathname) : aPrologue + aEpilogue;
+					My.MyProject.Computer.FileSystem.WriteAllText(this.OutputPathname, aText.Substring(0, aText.Length - aEpilogue.Length) + mFormatter.FormatEntry(entry) + aEpilogue, false);
 				}
 				catch (Exception exc)
 				{

@@ -9,9 +9,10 @@ Imports DocsServer_API.API
 ''' </summary>
 Public Module StandInServer
     Public Const Port As Integer = 8751
+    Public ReadOnly DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DocsServerData.xml")
 
     Public Function Connect(Optional ByVal user As String = "sysop", Optional ByVal password As String = "sysop") As IDisposable
-        Dim server = DocsServer.StandIn.Start(Port, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DocsServerData.xml"))
+        Dim server = DocsServer.StandIn.Start(Port, DataFile)
         Common.InitServices("127.0.0.1:" & Port, user, password, False, eNumServices.All, 400)
         Return server
     End Function

@@ -1,0 +1,24 @@
+Imports DocsServer_API.API
+
+Public Class CabinetTests
+
+    <Fact>
+    Public Sub Cabinets_ComeWithTheirFieldsAndTabs()
+        Using Connect()
+            Assert.Equal({"Invoices", "Contracts"}, service_Cabinets_Get().Select(Function(c) c.Name))
+            Dim invoices = service_Cabinet_Get(2)
+            Assert.Equal({"Number", "Customer"}, invoices.Fields.OrderBy(Function(f) f.FieldIndex).Select(Function(f) f.Description))
+            Assert.Equal({"Contract", "Annexes"}, service_DocumentTabs_Get(10000).Select(Function(t) t.Description))
+            Assert.Null(service_Cabinet_Get(99))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Service_Abort_LeavesTheNextCallWorking()
+        Using Connect()
+            service_Abort()
+            Assert.Equal(2, service_Cabinets_Get().Length)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,100 @@
+using System;
+using System.Collections;
+using System.IO;
+using System.Linq;
+using Xunit;
+using XLoggerWrapperLogDataBase;
+
+namespace LoggerTests
+{
+    public class XLoggerTests : IDisposable
+    {
+        readonly string dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"));
+
+        string LogFile
+        {
+            get { return Path.Combine(dir, DateTime.Now.ToString("yyyy-MM-dd") + ".xlog"); }
+        }
+
+        public void Dispose()
+        {
+            Directory.Delete(dir, true);
+        }
+
+        /// <summary>
+        /// Runs action in a new AppDomain whose config file holds LogsFolder (this test's folder)
+        /// and Verbose: ConfigurationManager reads appSettings once per domain, and a new domain
+        /// also starts Logger and XLoggerMethods afresh. Returns what action left as "result".
+        /// </summary>
+        object Run(CrossAppDomainDelegate action, string verbose)
+        {
+            Directory.CreateDirectory(dir);
+            string config = Path.Combine(dir, "test.config");
+            File.WriteAllText(config, "<configuration><appSettings><add key=\"LogsFolder\" value=\"" + dir
+                + "\" /><add key=\"Verbose\" value=\"" + verbose + "\" /></appSettings></configuration>");
+            AppDomainSetup setup = new AppDomainSetup { ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, ConfigurationFile = config };
+            AppDomain domain = AppDomain.CreateDomain("XLoggerTests", null, setup);
+            try
+            {
+                domain.DoCallBack(action);
+                return domain.GetData("result");
+            }
+            finally
+            {
+                AppDomain.Unload(domain);
+            }
+        }
+
+        static void WriteIncidents()
+        {
+            foreach (string message in new[] { "b", "a", "c" })
+                XLoggerMethods.WriteError(new Exception(message), null, false);
+        }
+
+        [Theory]
+        [InlineData("False", new[] { "error" })]
+        [InlineData("True", new[] { "info", "warning", "error" })]
+        public void WritesTheDaysFileInItsFolder_InfoAndWarningsOnlyInVerboseMode(string verbose, string[] expected)
+        {
+            Run(() =>
+            {
+                XLoggerMethods.WriteInfo("info");
+                XLoggerMethods.WriteWarning("warning");
+                XLoggerMethods.WriteError("error");
+            }, verbose);
+
+            Assert.Equal(expected, LoggerTests.Messages(LogFile));
+        }
+
+        [Fact]
+        public void WriteErrorNumbersIncidents_OpenLogErrorFindsOne()
+        {
+            object[] result = (object[])Run(() =>
+            {
+                WriteIncidents();
+                SortedList found = XLoggerViewer.OpenLogError(2);
+                SortedList none = XLoggerViewer.OpenLogError(7);
+                File.WriteAllText(Path.Combine(XLoggerMethods.CurrentLogDirectoryPath, "zz.xlog"), "not xml");
+                AppDomain.CurrentDomain.SetData("result", new object[] {
+                    ((LoggerDatabase.EntryRow)found.GetKey(0)).Message, none.Count, XLoggerViewer.OpenLogError(2) == null });
+            }, "False");
+
+            LoggerDatabase db = new LoggerDatabase();
+            db.ReadXml(LogFile);
+            Assert.Equal(new[] { 1, 2, 3 }, db.Entry.Rows.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id));
+            Assert.Equal(new object[] { "a", 0, true }, result);
+        }
+
+        [Fact]
+        public void OpenFileSortsByTheColumnAndOrderAsked_MissingFileGivesNull()
+        {
+            Run(WriteIncidents, "False");
+
+            Func<EnumErrorsColumns, EnumSortOrder, string> open = (column, order) => string.Concat(
+                XLoggerViewer.OpenFile(LogFile, column, order).Keys.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id + r.Message));
+            Assert.Equal("2a1b3c", open(EnumErrorsColumns.Message, EnumSortOrder.Ascending));
+            Assert.Equal("3c2a1b", open(EnumErrorsColumns.Id, EnumSortOrder.Descending));
+            Assert.Null(XLoggerViewer.OpenFile(Path.Combine(dir, "missing.xlog"), EnumErrorsColumns.Id, EnumSortOrder.Ascending));
+        }
+    }
+}
