@@ -100,7 +100,7 @@ Public Class InformationServer
         mStore.Caller()
         Dim saved As Info.Index
         If index.Id <= 0 Then
-            saved = New Info.Index With {.Id = mStore.NextId(), .ProjectId = index.ProjectId, .TimeStamp = Now, .Images = New Info.Image() {}}
+            saved = New Info.Index With {.Id = mStore.NextId(), .ProjectId = index.ProjectId, .FieldValues = index.FieldValues, .TimeStamp = Now, .Images = New Info.Image() {}}
             mStore.Indexes.Add(saved)
             mStore.AuditIndex(saved, Mgmt.EnumIndexAuditType.Create)
             If lockNewIndex Then mStore.Lock(saved, owner, machineName, False, False)

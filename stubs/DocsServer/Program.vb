@@ -25,6 +25,7 @@ Public Class StandIn
     Private Sub Host(ByVal service As Object, ByVal contract As Type, ByVal port As Integer, ByVal path As String)
         Dim serviceHost As New ServiceHost(service, New Uri(String.Format("http://127.0.0.1:{0}{1}", port, path)))
         serviceHost.AddServiceEndpoint(contract, New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue}, "")
+        serviceHost.Description.Behaviors.Find(Of ServiceDebugBehavior)().IncludeExceptionDetailInFaults = True
         serviceHost.Open()
         mHosts.Add(serviceHost)
     End Sub

@@ -44,7 +44,7 @@ Public Class Store
                 index.Images = x.<Image>.Select(Function(m) New Info.Image With {.Id = CInt(m.@id), .Url = m.@url, .IndexId = index.Id, .ProjectId = id}).ToArray()
                 Indexes.Add(index)
             Next
-            Retention(id) = c.<Retention>.Select(Function(r) New Info.RetentionSchedule With {.Id = CInt(r.@id), .CategoryName = r.@category, .Target = r.@target}).ToList()
+            Retention(id) = c.<Retention>.Select(Function(r) New Info.RetentionSchedule With {.Id = CInt(r.@id), .CategoryName = r.@category, .Target = r.@target, .Status = [Enum].Parse(GetType(Info.EnumRetentionStatus), r.@status)}).ToList()
         Next
         For Each t In data.<Token>
             Tokens(t.@id) = t.@values.Split("|"c)
