@@ -12,7 +12,7 @@ Public Class _Default
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreLoad
 
-        Dim strFields = HttpUtility.UrlDecode(Me.ClientQueryString)
+        Dim strFields = HttpUtility.UrlDecode(Me.ClientQueryString.TrimStart("?"))
         Dim fields = strFields.Split("/")
         If fields.Length < 1 Then Exit Sub
         If IsPostBack Then Exit Sub

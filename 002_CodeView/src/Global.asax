@@ -1,0 +1,1 @@
+<%@ Application Language="C#" Inherits="CodeView.Global_asax" %>
