@@ -20,6 +20,9 @@ namespace LoggerTests
             Logger.Listeners.Clear();
             Logger.Listeners.Add(new FileLoggerListener(Path.Combine(dir, "log.xlog"), 0));
             Logger.Listeners.Add(new FileLoggerListener(Path.Combine(dir, "log.txt"), 0) { Formatter = new TextLoggerFormatter() });
+            // Mono's event log writes its entries as files under this folder.
+            Environment.SetEnvironmentVariable("MONO_EVENTLOG_TYPE", "local:" + Path.Combine(dir, "events"));
+            Logger.Listeners.Add(new EventLogLoggerListener("LoggerTests"));
         }
 
         public void Dispose()
@@ -53,6 +56,7 @@ namespace LoggerTests
             Assert.Contains("Value: 42", text);
             Assert.Contains("Message: second", text);
             Assert.EndsWith("Log End", text);
+            Assert.Contains(Directory.GetFiles(Path.Combine(dir, "events"), "*", SearchOption.AllDirectories), f => File.ReadAllText(f).Contains("<Message>second</Message>"));
         }
 
         [Theory]
