@@ -1,6 +1,5 @@
 ' Stand-in for the document server: what it holds, in memory, seeded from its data file
 ' (DocsServerData.xml), and the rules that the three services share.
-Imports System.ServiceModel.Channels
 Imports DocsServer_API
 Imports Info = DocsServer_API.InformationService
 Imports Mgmt = DocsServer_API.ManagementService
