@@ -37,7 +37,7 @@ Public Class _Default
 
             End If
 
-            For Each fld In cabinet.Fields.Where(Function(x) x.Description.ToLower() = current.pair(0).ToLower)
+            For Each fld In cabinet.Fields.Where(Function(x) current.pair.Length > 1 AndAlso x.Description.ToLower() = current.pair(0).ToLower)
                 vals(fld.FieldIndex) = current.pair(1)
                 sName += current.pair(1)
             Next
@@ -49,7 +49,7 @@ Public Class _Default
 
         Dim sdate = String.Format("{0:yyyyMMddhhmmss}.PDF", Now())
 
-        Me.ContentType = "application/pdf"
+        If fileBase64 IsNot Nothing Then Me.ContentType = "application/pdf"
 
         Dim absUrl = Request.Url.ToString().Replace(Request.RawUrl, "")
 

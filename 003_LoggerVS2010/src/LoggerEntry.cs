@@ -25,8 +25,7 @@ namespace Logger_VS2010
 		string mThreadName;
 		string mSourceMethod;
 		/// <summary>
-		/// May be null, in which case no detail lines are written. If present, a null value inside
-		/// it makes TransformEntry throw.
+		/// May be null, in which case no detail lines are written. A null value inside it is kept.
 		/// </summary>
 		NameValueCollection mDetails;
 

@@ -16,10 +16,9 @@ namespace Logger_VS2010
 		{
 			StringWriter mStringWriter = new StringWriter();
 			
-			// The id and type come out on the same line with no separator between them. The id is
-			// -1 unless a caller passed one.
+			// The id and the type each take a line. The id is -1 unless a caller passed one.
 			mStringWriter.Write("\r\n\tId: " + Conversions.ToString(entry.Id));
-			mStringWriter.Write("Logger - " + entry.Type.ToString());
+			mStringWriter.Write("\r\n\tLogger - " + entry.Type.ToString());
 			
 			if (entry.Message != null)
 			{
@@ -103,9 +102,8 @@ namespace Logger_VS2010
 				foreach (var aKey in entry.Details.AllKeys)
 				{
 					string aName = Conversions.ToString(aKey);
-					// A key whose value is null throws here, because NameValueCollection returns
-					// null for it and Trim is then called on null.
-					entry.Details[aName] = entry.Details[aName].Trim();
+					// A key added with a null value stays null.
+					entry.Details[aName] = entry.Details[aName]?.Trim();
 				}
 			}
 		}

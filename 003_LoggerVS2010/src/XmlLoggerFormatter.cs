@@ -64,8 +64,8 @@ namespace Logger_VS2010
 					string aName = Conversions.ToString(aKey);
 					mStringWriter.WriteLine("\t<Detail>");
 					mStringWriter.WriteLine("\t\t<Name>" + CleanString(aName) + "</Name>");
-					// CleanString throws ArgumentNullException when a detail value is null.
-					mStringWriter.WriteLine("\t\t<Value>" + CleanString(entry.Details[aName]) + "</Value>");
+					// A detail added with a null value is written as an empty Value.
+					mStringWriter.WriteLine("\t\t<Value>" + CleanString(entry.Details[aName] ?? string.Empty) + "</Value>");
 					mStringWriter.WriteLine("\t</Detail>");
 				}
 			}
@@ -105,7 +105,7 @@ namespace Logger_VS2010
 				foreach (var aKey in entry.Details.AllKeys)
 				{
 					string aName = Conversions.ToString(aKey);
-					entry.Details[aName] = entry.Details[aName].Trim();
+					entry.Details[aName] = entry.Details[aName]?.Trim();
 				}
 			}
 		}

@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Specialized;
 using System.IO;
 using System.Linq;
 using Logger_VS2010;
@@ -23,6 +24,7 @@ namespace LoggerTests
             // Mono's event log writes its entries as files under this folder.
             Environment.SetEnvironmentVariable("MONO_EVENTLOG_TYPE", "local:" + Path.Combine(dir, "events"));
             Logger.Listeners.Add(new EventLogLoggerListener("LoggerTests"));
+            Logger.Listeners.Add(new DebugLoggerListener { Formatter = new TextLoggerFormatter() });
         }
 
         public void Dispose()
@@ -47,16 +49,19 @@ namespace LoggerTests
         {
             Logger.WriteInfo("first", 42);
             Logger.WriteWarning("second");
+            Logger.WriteError("third", new NameValueCollection { { "empty", null } });
 
-            Assert.Equal(new[] { "first", "second" }, Messages(Path.Combine(dir, "log.xlog")));
+            Assert.Equal(new[] { "first", "second", "third" }, Messages(Path.Combine(dir, "log.xlog")));
             string text = File.ReadAllText(Path.Combine(dir, "log.txt"));
             Assert.StartsWith("Log Start", text);
             Assert.Contains("Message: first", text);
             Assert.Contains("Name: Int32", text);
             Assert.Contains("Value: 42", text);
             Assert.Contains("Message: second", text);
+            Assert.Contains("Message: third", text);
             Assert.EndsWith("Log End", text);
             Assert.Contains(Directory.GetFiles(Path.Combine(dir, "events"), "*", SearchOption.AllDirectories), f => File.ReadAllText(f).Contains("<Message>second</Message>"));
+            Assert.Contains(Directory.GetFiles(Path.Combine(dir, "events"), "*", SearchOption.AllDirectories), f => File.ReadAllText(f).Contains("<Message>third</Message>"));
         }
 
         [Theory]
