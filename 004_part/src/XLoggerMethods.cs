@@ -14,6 +14,9 @@ public class XLoggerMethods
 {
     private static string mDesktopCurrentFileName;
     private static string mDesktopCurrentFileNameSession;
+    // Held while the listeners are rebuilt, while an entry is written, and while an incident is
+    // numbered and written, so concurrent requests neither rebuild the list twice nor share an id.
+    private static readonly object mLock = new object();
     public XLoggerMethods()
     {
     }
@@ -23,6 +26,7 @@ public class XLoggerMethods
     {
         // Listeners are rebuilt on first use and whenever the date passes midnight, which rolls
         // logging over to a new daily file such as 2024-05-01.xlog.
+        lock (mLock)
         if (Logger_VS2010.Logger.Listeners.Count == 0 || DayChanged)
         {
             try
@@ -298,9 +302,8 @@ public class XLoggerMethods
     {
         get
         {
-            // The check is on Application, yet Session is read next, so a request without session
-            // state reaches Session while it is null.
-            if (HttpContext.Current == null || HttpContext.Current.Application == null)
+            // A request without session state, like a desktop host, keeps the name in a static field.
+            if (HttpContext.Current == null || HttpContext.Current.Session == null)
                 return DesktopCurrentFileNameSession;
             object o = HttpContext.Current.Session["CurrentFileName"];
             if (o != null)
@@ -311,7 +314,7 @@ public class XLoggerMethods
         }
         set
         {
-            if (HttpContext.Current == null || HttpContext.Current.Application == null)
+            if (HttpContext.Current == null || HttpContext.Current.Session == null)
             {
                 DesktopCurrentFileNameSession = value;
                 return;
@@ -393,7 +396,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteInfo(message);
+            lock (mLock) Logger_VS2010.Logger.WriteInfo(message);
         }
         catch { }
     }
@@ -410,7 +413,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteInfo(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteInfo(message, details);
         }
         catch { }
     }
@@ -427,7 +430,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteInfo(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteInfo(message, details);
         }
         catch { }
     }
@@ -444,7 +447,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteWarning(message);
+            lock (mLock) Logger_VS2010.Logger.WriteWarning(message);
         }
         catch { }
     }
@@ -461,7 +464,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteWarning(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteWarning(message, details);
         }
         catch { }
     }
@@ -478,7 +481,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteWarning(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteWarning(message, details);
         }
         catch { }
     }
@@ -494,7 +497,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteError(message);
+            lock (mLock) Logger_VS2010.Logger.WriteError(message);
         }
         catch { }
     }
@@ -509,7 +512,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteError(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteError(message, details);
         }
         catch { }
     }
@@ -524,7 +527,7 @@ public class XLoggerMethods
         InitializeLogger();
         try
         {
-            Logger_VS2010.Logger.WriteError(message, details);
+            lock (mLock) Logger_VS2010.Logger.WriteError(message, details);
         }
         catch { }
     }
@@ -545,10 +548,15 @@ public class XLoggerMethods
                 return;
             }
             // The number is read before logging so the same value is stored with the entry and
-            // passed to the error page, where OpenLogError can find it.
-            int id = XLoggerMethods.GetLastId();
-            InitializeLogger();
-            Logger.WriteError(ex, id, LoggerDomain.WEB);
+            // passed to the error page, where OpenLogError can find it; the lock keeps another
+            // request from reading the same number before this entry is written.
+            int id;
+            lock (mLock)
+            {
+                id = XLoggerMethods.GetLastId();
+                InitializeLogger();
+                Logger.WriteError(ex, id, LoggerDomain.WEB);
+            }
             if (redirectToIncidentPage && page != null)
             {
                 // Redirect throws ThreadAbortException to end the request; the empty catch below
@@ -574,13 +582,15 @@ public class XLoggerMethods
             // retrieve them by number.
             int id = 0;
             InitializeLogger();
-            Logger.WriteError(ex, id, LoggerDomain.WEB);
+            lock (mLock) Logger.WriteError(ex, id, LoggerDomain.WEB);
         }
 
         catch (Exception ex1)
         {
             EventLog.WriteEntry("xlogger", ex1.Message);
         }
+        if (throwError)
+            System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex).Throw();
 
     }
     #endregion

@@ -2,6 +2,8 @@ using System;
 using System.Collections;
 using System.IO;
 using System.Linq;
+using System.Threading;
+using System.Web;
 using Xunit;
 using XLoggerWrapperLogDataBase;
 
@@ -52,18 +54,27 @@ namespace LoggerTests
         }
 
         [Theory]
-        [InlineData("False", new[] { "error" })]
-        [InlineData("True", new[] { "info", "warning", "error" })]
+        [InlineData("False", new[] { "error", "rethrown" })]
+        [InlineData("True", new[] { "info", "warning", "error", "rethrown" })]
         public void WritesTheDaysFileInItsFolder_InfoAndWarningsOnlyInVerboseMode(string verbose, string[] expected)
         {
-            Run(() =>
+            object rethrown = Run(() =>
             {
                 XLoggerMethods.WriteInfo("info");
                 XLoggerMethods.WriteWarning("warning");
                 XLoggerMethods.WriteError("error");
+                try
+                {
+                    XLoggerMethods.WriteError(new Exception("rethrown"), true);
+                }
+                catch (Exception ex)
+                {
+                    AppDomain.CurrentDomain.SetData("result", ex.Message);
+                }
             }, verbose);
 
             Assert.Equal(expected, LoggerTests.Messages(LogFile));
+            Assert.Equal("rethrown", rethrown);
         }
 
         [Fact]
@@ -75,14 +86,41 @@ namespace LoggerTests
                 SortedList found = XLoggerViewer.OpenLogError(2);
                 SortedList none = XLoggerViewer.OpenLogError(7);
                 File.WriteAllText(Path.Combine(XLoggerMethods.CurrentLogDirectoryPath, "zz.xlog"), "not xml");
-                AppDomain.CurrentDomain.SetData("result", new object[] {
-                    ((LoggerDatabase.EntryRow)found.GetKey(0)).Message, none.Count, XLoggerViewer.OpenLogError(2) == null });
+                object[] seen = { ((LoggerDatabase.EntryRow)found.GetKey(0)).Message, none.Count, XLoggerViewer.OpenLogError(2) == null, null };
+                // In a request without session state, such as a static file's, the file found is
+                // kept as outside a request.
+                HttpContext.Current = new HttpContext(new HttpRequest("", "http://localhost/", ""), new HttpResponse(TextWriter.Null));
+                XLoggerMethods.CurrentFileNameSession = "a.xlog";
+                seen[3] = XLoggerMethods.CurrentFileNameSession;
+                AppDomain.CurrentDomain.SetData("result", seen);
             }, "False");
 
             LoggerDatabase db = new LoggerDatabase();
             db.ReadXml(LogFile);
             Assert.Equal(new[] { 1, 2, 3 }, db.Entry.Rows.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id));
-            Assert.Equal(new object[] { "a", 0, true }, result);
+            Assert.Equal(new object[] { "a", 0, true, "a.xlog" }, result);
+        }
+
+        [Fact]
+        public void ErrorsWrittenAtOnceOnFirstUse_EachReachTheFileOnce()
+        {
+            object listeners = Run(() =>
+            {
+                Barrier start = new Barrier(8);
+                Thread[] threads = Enumerable.Range(0, 8).Select(i => new Thread(() =>
+                {
+                    start.SignalAndWait();
+                    XLoggerMethods.WriteError("e" + i);
+                })).ToArray();
+                foreach (Thread thread in threads)
+                    thread.Start();
+                foreach (Thread thread in threads)
+                    thread.Join();
+                AppDomain.CurrentDomain.SetData("result", Logger_VS2010.Logger.Listeners.Count);
+            }, "False");
+
+            Assert.Equal(2, listeners);
+            Assert.Equal(Enumerable.Range(0, 8).Select(i => "e" + i), LoggerTests.Messages(LogFile).OrderBy(m => m));
         }
 
         [Fact]
