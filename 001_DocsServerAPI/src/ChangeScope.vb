@@ -18,8 +18,9 @@ Public Class ChangeScope(Of T As Class)
             ' Runs after the scope is created, so it executes inside it.
             CredentialsManager.Instance.SetUserNamePassword()
         Catch ex As Exception
-            ' Errors are logged and not rethrown, so construction never fails.
+            ' Errors are logged and rethrown, so no call goes out without the scope and credentials.
             XLoggerMethods.WriteError(ex, False)
+            Throw
         End Try
 
     End Sub
@@ -32,7 +33,7 @@ Public Class ChangeScope(Of T As Class)
         ' Only the first call disposes the scope.
         If Not Me.disposedValue Then
             If disposing Then
-                mScope.Dispose()
+                mScope?.Dispose()
             End If
 
         End If

@@ -238,7 +238,7 @@ Public Class SampleCode
             If (lockResult.Success) Then
                 Console.WriteLine("Index was locked using service_Index_LockById.")
                 '--- Add this index to the list of indexes to lock
-                indexIds.Add(indexId)
+                indexIds.Add(theIndex.Id)
 
                 '--- Change the Key value of this Index
                 theIndex.FieldValues = fieldValues.ToArray()

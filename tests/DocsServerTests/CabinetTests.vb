@@ -19,6 +19,13 @@ Public Class CabinetTests
             service_Abort()
             Assert.Equal(2, service_Cabinets_Get().Length)
         End Using
+        ' A scope over a client that can no longer open raises that failure, and no call goes out.
+        Dim aborted As New InformationService.InformationServiceClient(New ServiceModel.BasicHttpBinding(), New ServiceModel.EndpointAddress("http://127.0.0.1:" & Port & "/"))
+        aborted.Abort()
+        Assert.Throws(Of ObjectDisposedException)(Sub()
+                                                      Using New ChangeScope(Of InformationService.IInformationService)(aborted)
+                                                      End Using
+                                                  End Sub)
     End Sub
 
 End Class
