@@ -5,6 +5,7 @@ using System.Configuration;
 using System.Data;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
 using System.Web;
 using System.Web.UI;
 using XLoggerWrapperLogDataBase;
@@ -70,8 +71,9 @@ public class XLoggerMethods
     }
   
     /// <summary>
-    /// Returns the next incident number: 1 when no log file exists, the last entry's Id plus 1
-    /// otherwise, and -1 on any failure, including a file with no entries.
+    /// Returns the next incident number: 1 when no log file exists, the largest Id in the newest
+    /// file plus 1 otherwise (entries that are no incidents carry 0 or -1), and -1 on any failure,
+    /// including a file with no entries.
     /// </summary>
     public static int GetLastId()
     {
@@ -90,7 +92,8 @@ public class XLoggerMethods
             DataRowView last = null;
             foreach (DataRowView r in nodeView)
             {
-                last = r;
+                if (last == null || (int)r.Row["Id"] > (int)last.Row["Id"])
+                    last = r;
             }
             return int.Parse(last.Row["Id"].ToString()) + 1;
         }
@@ -100,10 +103,10 @@ public class XLoggerMethods
 
     public static string GetLastFile()
     {
-        // The last file returned by GetFiles is treated as the newest; this relies on the
-        // yyyy-MM-dd names coming back in date order.
+        // The last file by name is the newest, since the names are yyyy-MM-dd; GetFiles may
+        // return them in any order (it does on Linux).
         DirectoryInfo dir = new DirectoryInfo(CurrentLogDirectoryPath);
-        FileInfo[] info = dir.GetFiles("*.xlog");
+        FileInfo[] info = dir.GetFiles("*.xlog").OrderBy(f => f.Name, StringComparer.Ordinal).ToArray();
         string filename = "";
         foreach (FileInfo f in info)
         {
@@ -117,7 +120,7 @@ public class XLoggerMethods
     {
         Stack lst = new Stack();
         DirectoryInfo dir = new DirectoryInfo(CurrentLogDirectoryPath);
-        foreach (FileInfo f in dir.GetFiles("*.xlog"))
+        foreach (FileInfo f in dir.GetFiles("*.xlog").OrderBy(f => f.Name, StringComparer.Ordinal))
         {
             lst.Push(f.Name);
         }
@@ -127,7 +130,7 @@ public class XLoggerMethods
     {
         Stack lst = new Stack();
         DirectoryInfo dir = new DirectoryInfo(CurrentLogDirectoryPath);
-        foreach (FileInfo f in dir.GetFiles("*.xlog"))
+        foreach (FileInfo f in dir.GetFiles("*.xlog").OrderBy(f => f.Name, StringComparer.Ordinal))
         {
             lst.Push(Path.Combine(CurrentLogDirectoryPath, f.Name));
         }

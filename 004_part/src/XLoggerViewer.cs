@@ -1,5 +1,6 @@
 using System;
 using System.Collections;
+using System.Linq;
 using XLoggerWrapperLogDataBase;
 
 public class XLoggerViewer
@@ -12,8 +13,8 @@ public class XLoggerViewer
     {
         try
         {
-            // Files come off the stack in reverse of the order GetFiles returned them, so the last
-            // enumerated file is searched first.
+            // GetAllFiles pushes the files in name (date) order, so the newest comes off the stack
+            // first.
             Stack lst = XLoggerMethods.GetAllFiles();
             bool found = false;
             SortedList result = new SortedList();
@@ -49,9 +50,8 @@ public class XLoggerViewer
                     {
                         if (row.Id == id)
                         {
-                            // Entry and detail rows are paired by position, which assumes both
-                            // tables hold the same number of rows in the same order.
-                            result.Add(nodeView.Table.Rows[i], detailsView.Table.Rows[i]);
+                            // The entry's first detail row, or null when it has none.
+                            result.Add(nodeView.Table.Rows[i], row.GetChildRows("Entry_Detail").FirstOrDefault());
                             break;
                         }
                         i++;
@@ -94,9 +94,9 @@ public class XLoggerViewer
             {
                 try
                 {
-                    // A duplicate key or a missing detail row at this index throws; the entry is
-                    // then skipped silently.
-                    errorsList.Add(nodeView.Table.Rows[i], detailsView.Table.Rows[i]);
+                    // A duplicate key throws; the entry is then skipped silently. The value is the
+                    // entry's first detail row, or null when it has none.
+                    errorsList.Add(nodeView.Table.Rows[i], nodeView.Table.Rows[i].GetChildRows("Entry_Detail").FirstOrDefault());
                 }
                 catch (Exception) { }
             }

@@ -82,7 +82,14 @@ namespace LoggerTests
         {
             object[] result = (object[])Run(() =>
             {
+                // Earlier days' files, which the folder may list after today's.
+                for (int day = 1; day <= 20; day++)
+                    File.WriteAllText(Path.Combine(XLoggerMethods.CurrentLogDirectoryPath, "2000-01-" + day.ToString("00") + ".xlog"),
+                        "<LoggerDatabase xmlns=\"http://tempuri.org/LoggerDatabase.xsd\"><Entry><Id>0</Id><Message>old</Message></Entry></LoggerDatabase>");
                 WriteIncidents();
+                // An error that is no incident (Id 0) does not restart the numbers.
+                XLoggerMethods.WriteError(new Exception("d"), false);
+                XLoggerMethods.WriteError(new Exception("e"), null, false);
                 SortedList found = XLoggerViewer.OpenLogError(2);
                 SortedList none = XLoggerViewer.OpenLogError(7);
                 File.WriteAllText(Path.Combine(XLoggerMethods.CurrentLogDirectoryPath, "zz.xlog"), "not xml");
@@ -97,7 +104,7 @@ namespace LoggerTests
 
             LoggerDatabase db = new LoggerDatabase();
             db.ReadXml(LogFile);
-            Assert.Equal(new[] { 1, 2, 3 }, db.Entry.Rows.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id));
+            Assert.Equal(new[] { 1, 2, 3, 0, 4 }, db.Entry.Rows.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id));
             Assert.Equal(new object[] { "a", 0, true, "a.xlog" }, result);
         }
 
@@ -126,12 +133,20 @@ namespace LoggerTests
         [Fact]
         public void OpenFileSortsByTheColumnAndOrderAsked_MissingFileGivesNull()
         {
-            Run(WriteIncidents, "False");
+            Run(() =>
+            {
+                WriteIncidents();
+                XLoggerMethods.WriteError("plain");
+            }, "False");
 
-            Func<EnumErrorsColumns, EnumSortOrder, string> open = (column, order) => string.Concat(
-                XLoggerViewer.OpenFile(LogFile, column, order).Keys.Cast<LoggerDatabase.EntryRow>().Select(r => r.Id + r.Message));
-            Assert.Equal("2a1b3c", open(EnumErrorsColumns.Message, EnumSortOrder.Ascending));
-            Assert.Equal("3c2a1b", open(EnumErrorsColumns.Id, EnumSortOrder.Descending));
+            // Each entry, marked + when its detail is its own exception.
+            Func<EnumErrorsColumns, EnumSortOrder, string> open = (column, order) => string.Join(" ", XLoggerViewer.OpenFile(LogFile, column, order).Cast<DictionaryEntry>().Select(e =>
+            {
+                LoggerDatabase.EntryRow row = (LoggerDatabase.EntryRow)e.Key;
+                return row.Id + row.Message + (e.Value == null ? "" : ((System.Data.DataRow)e.Value)["Value"].ToString().Contains("Exception: " + row.Message) ? "+" : "?");
+            }));
+            Assert.Equal("2a+ 1b+ 3c+ -1plain", open(EnumErrorsColumns.Message, EnumSortOrder.Ascending));
+            Assert.Equal("3c+ 2a+ 1b+ -1plain", open(EnumErrorsColumns.Id, EnumSortOrder.Descending));
             Assert.Null(XLoggerViewer.OpenFile(Path.Combine(dir, "missing.xlog"), EnumErrorsColumns.Id, EnumSortOrder.Ascending));
         }
     }
