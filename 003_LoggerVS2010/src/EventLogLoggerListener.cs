@@ -1,6 +1,5 @@
 using System;
 using System.Diagnostics;
-using Microsoft.VisualBasic.CompilerServices;
 namespace Logger_VS2010
 {
 	/// <summary>
@@ -48,12 +47,9 @@ namespace Logger_VS2010
 				//write the formatted entry to the the event log
 				mEventLog.WriteEntry(mFormatter.FormatEntry(entry), eventEntryType);
 			}
-			catch (Exception exc)
+			catch (Exception ex)
 			{
-				ProjectData.SetProjectError(exc);
-				Exception ex = exc;
 				Trace.WriteLine(ex.ToString());
-				ProjectData.ClearProjectError();
 			}
 		}
 		

@@ -3,8 +3,6 @@ using System.Text;
 using System.Threading;
 using System.Diagnostics;
 using Logger_VS2010.My;
-using Microsoft.VisualBasic.CompilerServices;
-using Microsoft.VisualBasic.FileIO;
 using System.Security.Permissions;
 namespace Logger_VS2010
 {
@@ -43,12 +41,12 @@ namespace Logger_VS2010
 			mOutputPathname = outputPathname;
 			// Mutex names cannot contain '\\'. Replacing :, / and \\ with '|' lets every process
 			// using the same path build the same name, so they all share one mutex.
-			StringBuilder aHelper2 = new StringBuilder(outputPathname);
-			aHelper2.Replace(':', '|');
-			aHelper2.Replace('/', '|');
-			aHelper2.Replace('\\', '|');
+			StringBuilder aMutexName = new StringBuilder(outputPathname);
+			aMutexName.Replace(':', '|');
+			aMutexName.Replace('/', '|');
+			aMutexName.Replace('\\', '|');
 			
-			mMutex = new Mutex(false, aHelper2.ToString());
+			mMutex = new Mutex(false, aMutexName.ToString());
 		}
 		/// <summary>
 		/// Unrestricted is asserted so callers with less file permission can still write the log.
@@ -77,12 +75,9 @@ namespace Logger_VS2010
 					string aText = System.IO.File.Exists(this.OutputPathname) ? My.MyProject.Computer.FileSystem.ReadAllText(this.OutputPathname) : aPrologue + aEpilogue;
 					My.MyProject.Computer.FileSystem.WriteAllText(this.OutputPathname, aText.Substring(0, aText.Length - aEpilogue.Length) + mFormatter.FormatEntry(entry) + aEpilogue, false);
 				}
-				catch (Exception exc)
+				catch (Exception ex)
 				{
-					ProjectData.SetProjectError(exc);
-					Exception ex = exc;
 					Trace.WriteLine(ex.ToString());
-					ProjectData.ClearProjectError();
 				}
 				
 				// Released outside the try block so the mutex is freed even when the write fails,

@@ -1,12 +1,7 @@
 using System;
 using System.Threading;
-using System.Collections;
-using System.Security.Permissions;
 using System.Collections.Specialized;
-using System.Runtime.CompilerServices;
 using System.Diagnostics;
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 namespace Logger_VS2010
 {
 	/// <summary>
@@ -127,10 +122,9 @@ namespace Logger_VS2010
 			// throws.
 			foreach (object aDetail in details)
 			{
-				object aDetailCopy = RuntimeHelpers.GetObjectValue(aDetail);
-				if (aDetailCopy != null)
+				if (aDetail != null)
 				{
-					aDetails.Add(aDetailCopy.GetType().Name, aDetailCopy.ToString());
+					aDetails.Add(aDetail.GetType().Name, aDetail.ToString());
 				}
 			}
 			
@@ -155,10 +149,9 @@ namespace Logger_VS2010
 			NameValueCollection aDetails = new NameValueCollection();
 			foreach (object aDetail in details)
 			{
-				object aDetailCopy = RuntimeHelpers.GetObjectValue(aDetail);
-				if (aDetailCopy != null)
+				if (aDetail != null)
 				{
-					aDetails.Add(aDetailCopy.GetType().Name, aDetailCopy.ToString());
+					aDetails.Add(aDetail.GetType().Name, aDetail.ToString());
 				}
 			}
 			
@@ -183,10 +176,9 @@ namespace Logger_VS2010
 			NameValueCollection aDetails = new NameValueCollection();
 			foreach (object aDetail in details)
 			{
-				object aDetailCopy = RuntimeHelpers.GetObjectValue(aDetail);
-				if (aDetailCopy != null)
+				if (aDetail != null)
 				{
-					aDetails.Add(aDetailCopy.GetType().Name, aDetailCopy.ToString());
+					aDetails.Add(aDetail.GetType().Name, aDetail.ToString());
 				}
 			}
 			
@@ -225,7 +217,7 @@ namespace Logger_VS2010
 			}
 		}
 		
-		//stack trace helpera
+		//stack trace helpers
 		static System.Diagnostics.StackFrame GetTopFrame()
 		{
 			return GetFrameWithOffset(1);
@@ -238,7 +230,7 @@ namespace Logger_VS2010
 		static System.Diagnostics.StackFrame GetFrameWithOffset(int offset)
 		{
 			StackTrace aStackTrace = new StackTrace(true);
-			return aStackTrace.GetFrame(checked(2 + offset));
+			return aStackTrace.GetFrame(2 + offset);
 		}
 		static void WriteEntry(LoggerEntryType type, string message, NameValueCollection details, System.Diagnostics.StackFrame stackFrame)
 		{
@@ -290,8 +282,8 @@ namespace Logger_VS2010
 					
 					// This compares the method's metadata token with the thread id. On a match,
 					// the entry is rebuilt with the token as ThreadId and a fresh time.
-					int aImpliedThreadId = aMethodBase.MetadataToken;
-					if (Strings.StrComp(aEntry.ThreadId, aImpliedThreadId.ToString(), CompareMethod.Binary) == 0)
+					int aMetadataToken = aMethodBase.MetadataToken;
+					if (aEntry.ThreadId == aMetadataToken.ToString())
 					{
 						aEntry = new LoggerEntry() {
 							Id = aEntry.Id,
@@ -300,7 +292,7 @@ namespace Logger_VS2010
 							DomainName = aEntry.DomainName,
 							Message = aEntry.Message,
 							SourceMethod = aEntry.SourceMethod,
-							ThreadId = Conversions.ToString(aMethodBase.MetadataToken),
+							ThreadId = aMetadataToken.ToString(),
 							ThreadName = aEntry.ThreadName,
 							Time = DateTime.Now,
 							Type = aEntry.Type

@@ -1,7 +1,5 @@
 using System;
 using System.IO;
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 namespace Logger_VS2010
 {
 	/// <summary>
@@ -14,59 +12,56 @@ namespace Logger_VS2010
 		const string Epilogue = "Log End";
 		public string FormatEntry(LoggerEntry entry)
 		{
-			StringWriter mStringWriter = new StringWriter();
+			StringWriter aStringWriter = new StringWriter();
 			
 			// The id and the type each take a line. The id is -1 unless a caller passed one.
-			mStringWriter.Write("\r\n\tId: " + Conversions.ToString(entry.Id));
-			mStringWriter.Write("\r\n\tLogger - " + entry.Type.ToString());
+			aStringWriter.Write("\r\n\tId: " + entry.Id.ToString());
+			aStringWriter.Write("\r\n\tLogger - " + entry.Type.ToString());
 			
 			if (entry.Message != null)
 			{
-				mStringWriter.Write("\r\n\tMessage: " + entry.Message);
+				aStringWriter.Write("\r\n\tMessage: " + entry.Message);
 			}
 			
 			// DateTime.MinValue stands for "time not set", so the Time line is written only when a
 			// real time is present.
 			if (entry.Time.CompareTo(DateTime.MinValue) != 0)
 			{
-				mStringWriter.Write("\r\n\tTime: " + entry.Time.ToString("g"));
+				aStringWriter.Write("\r\n\tTime: " + entry.Time.ToString("g"));
 			}
-			// StrComp treats null and "" as equal, so an empty string is skipped here just as null
-			// is.
-			if (Strings.StrComp(entry.DomainId, null) != 0)
+			// An empty string is skipped here just as null is.
+			if (!string.IsNullOrEmpty(entry.DomainId))
 			{
-				mStringWriter.Write("\r\n\tDomain Id: " + entry.DomainId);
+				aStringWriter.Write("\r\n\tDomain Id: " + entry.DomainId);
 			}
-			if (Strings.StrComp(entry.DomainName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.DomainName))
 			{
-				mStringWriter.Write("\r\n\tDomain Name: " + entry.DomainName);
+				aStringWriter.Write("\r\n\tDomain Name: " + entry.DomainName);
 			}
-			if (Strings.StrComp(entry.ThreadId, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadId))
 			{
-				mStringWriter.Write("\r\n\tThread Id: " + entry.ThreadId);
+				aStringWriter.Write("\r\n\tThread Id: " + entry.ThreadId);
 			}
-			if (Strings.StrComp(entry.ThreadName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadName))
 			{
-				mStringWriter.Write("\r\n\tThread Name: " + entry.ThreadName);
+				aStringWriter.Write("\r\n\tThread Name: " + entry.ThreadName);
 			}
-			if (Strings.StrComp(entry.SourceMethod, null) != 0)
+			if (!string.IsNullOrEmpty(entry.SourceMethod))
 			{
-				mStringWriter.Write("\r\n\tSource Method: " + entry.SourceMethod);
+				aStringWriter.Write("\r\n\tSource Method: " + entry.SourceMethod);
 			}
 			if (entry.Details != null)
 			{
 				// Each detail writes its Name and Value as separate lines. A key added more than
 				// once comes back from the indexer as one comma-joined value.
-				foreach (var aKey in entry.Details.Keys)
+				foreach (string aName in entry.Details.Keys)
 				{
-					string aName = Conversions.ToString(aKey);
-					
-					mStringWriter.WriteLine("\r\n\tDetail - ");
-					mStringWriter.WriteLine("\r\n\t\tName: " + aName);
-					mStringWriter.WriteLine("\r\n\t\tValue: " + entry.Details[aName]);
+					aStringWriter.WriteLine("\r\n\tDetail - ");
+					aStringWriter.WriteLine("\r\n\t\tName: " + aName);
+					aStringWriter.WriteLine("\r\n\t\tValue: " + entry.Details[aName]);
 				}
 			}
-			return mStringWriter.ToString();
+			return aStringWriter.ToString();
 		}
 		/// <summary>
 		/// Trims text fields in place and stamps the current time on entries that have no time.
@@ -84,24 +79,23 @@ namespace Logger_VS2010
 			{
 				entry.Time = DateTime.Now;
 			}
-			if (Strings.StrComp(entry.DomainName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.DomainName))
 			{
 				entry.DomainName = entry.DomainName.Trim();
 			}
-			if (Strings.StrComp(entry.ThreadName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadName))
 			{
 				entry.ThreadName = entry.ThreadName.Trim();
 			}
-			if (Strings.StrComp(entry.SourceMethod, null) != 0)
+			if (!string.IsNullOrEmpty(entry.SourceMethod))
 			{
 				entry.SourceMethod = entry.SourceMethod.Trim();
 			}
 			if (entry.Details != null)
 			{
 				
-				foreach (var aKey in entry.Details.AllKeys)
+				foreach (string aName in entry.Details.AllKeys)
 				{
-					string aName = Conversions.ToString(aKey);
 					// A key added with a null value stays null.
 					entry.Details[aName] = entry.Details[aName]?.Trim();
 				}

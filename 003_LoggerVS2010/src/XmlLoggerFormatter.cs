@@ -1,8 +1,6 @@
 using System;
 using System.IO;
 using System.Text;
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 namespace Logger_VS2010
 {
 	/// <summary>
@@ -16,61 +14,60 @@ namespace Logger_VS2010
 		const string Epilogue = "</LoggerDatabase>";
 		public string FormatEntry(LoggerEntry entry)
 		{
-			StringWriter mStringWriter = new StringWriter();
+			StringWriter aStringWriter = new StringWriter();
 			
-			mStringWriter.WriteLine("<Entry>");
-			mStringWriter.WriteLine("\t<Id>" + CleanString(Conversions.ToString(entry.Id)) + "</Id>");
-			mStringWriter.WriteLine("\t<Type>" + CleanString(entry.Type.ToString()) + "</Type>");
+			aStringWriter.WriteLine("<Entry>");
+			aStringWriter.WriteLine("\t<Id>" + CleanString(entry.Id.ToString()) + "</Id>");
+			aStringWriter.WriteLine("\t<Type>" + CleanString(entry.Type.ToString()) + "</Type>");
 			
 			if (entry.Message != null)
 			{
-				mStringWriter.WriteLine("\t<Message>" + CleanString(entry.Message) + "</Message>");
+				aStringWriter.WriteLine("\t<Message>" + CleanString(entry.Message) + "</Message>");
 			}
 			
 			if (entry.Time.CompareTo(DateTime.MinValue) != 0)
 			{
 				// The "s" format gives a sortable ISO 8601 timestamp without an offset, for
 				// example 2020-01-31T13:45:00.
-				mStringWriter.WriteLine("\t<Time>" + CleanString(entry.Time.ToString("s")) + "</Time>");
+				aStringWriter.WriteLine("\t<Time>" + CleanString(entry.Time.ToString("s")) + "</Time>");
 			}
-			// StrComp counts "" as equal to null, so empty fields produce no element at all.
-			if (Strings.StrComp(entry.DomainId, null) != 0)
+			// Empty fields, like null ones, produce no element at all.
+			if (!string.IsNullOrEmpty(entry.DomainId))
 			{
-				mStringWriter.WriteLine("\t<DomainId>" + CleanString(entry.DomainId) + "</DomainId>");
+				aStringWriter.WriteLine("\t<DomainId>" + CleanString(entry.DomainId) + "</DomainId>");
 			}
-			if (Strings.StrComp(entry.DomainName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.DomainName))
 			{
-				mStringWriter.WriteLine("\t<DomainName>" + CleanString(entry.DomainName) + "</DomainName>");
+				aStringWriter.WriteLine("\t<DomainName>" + CleanString(entry.DomainName) + "</DomainName>");
 			}
-			if (Strings.StrComp(entry.ThreadId, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadId))
 			{
-				mStringWriter.WriteLine("\t<ThreadId>" + CleanString(entry.ThreadId) + "</ThreadId>");
+				aStringWriter.WriteLine("\t<ThreadId>" + CleanString(entry.ThreadId) + "</ThreadId>");
 			}
-			if (Strings.StrComp(entry.ThreadName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadName))
 			{
-				mStringWriter.WriteLine("\t<ThreadName>" + CleanString(entry.ThreadName) + "</ThreadName>");
+				aStringWriter.WriteLine("\t<ThreadName>" + CleanString(entry.ThreadName) + "</ThreadName>");
 			}
-			if (Strings.StrComp(entry.SourceMethod, null) != 0)
+			if (!string.IsNullOrEmpty(entry.SourceMethod))
 			{
-				mStringWriter.WriteLine("\t<SourceMethod>" + CleanString(entry.SourceMethod) + "</SourceMethod>");
+				aStringWriter.WriteLine("\t<SourceMethod>" + CleanString(entry.SourceMethod) + "</SourceMethod>");
 			}
 			if (entry.Details != null)
 			{
 				
 				// Detail names are written as element text rather than tag names, so any key
 				// string is allowed, including type names such as "Int32".
-				foreach (var aKey in entry.Details.Keys)
+				foreach (string aName in entry.Details.Keys)
 				{
-					string aName = Conversions.ToString(aKey);
-					mStringWriter.WriteLine("\t<Detail>");
-					mStringWriter.WriteLine("\t\t<Name>" + CleanString(aName) + "</Name>");
+					aStringWriter.WriteLine("\t<Detail>");
+					aStringWriter.WriteLine("\t\t<Name>" + CleanString(aName) + "</Name>");
 					// A detail added with a null value is written as an empty Value.
-					mStringWriter.WriteLine("\t\t<Value>" + CleanString(entry.Details[aName] ?? string.Empty) + "</Value>");
-					mStringWriter.WriteLine("\t</Detail>");
+					aStringWriter.WriteLine("\t\t<Value>" + CleanString(entry.Details[aName] ?? string.Empty) + "</Value>");
+					aStringWriter.WriteLine("\t</Detail>");
 				}
 			}
-			mStringWriter.Write("</Entry>");
-			return mStringWriter.ToString();
+			aStringWriter.Write("</Entry>");
+			return aStringWriter.ToString();
 		}
 		/// <summary>
 		/// Does the same normalisation as the text formatter. It trims in place and fills in a
@@ -87,24 +84,23 @@ namespace Logger_VS2010
 			{
 				entry.Time = DateTime.Now;
 			}
-			if (Strings.StrComp(entry.DomainName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.DomainName))
 			{
 				entry.DomainName = entry.DomainName.Trim();
 			}
-			if (Strings.StrComp(entry.ThreadName, null) != 0)
+			if (!string.IsNullOrEmpty(entry.ThreadName))
 			{
 				entry.ThreadName = entry.ThreadName.Trim();
 			}
-			if (Strings.StrComp(entry.SourceMethod, null) != 0)
+			if (!string.IsNullOrEmpty(entry.SourceMethod))
 			{
 				entry.SourceMethod = entry.SourceMethod.Trim();
 			}
 			if (entry.Details != null)
 			{
 				
-				foreach (var aKey in entry.Details.AllKeys)
+				foreach (string aName in entry.Details.AllKeys)
 				{
-					string aName = Conversions.ToString(aKey);
 					entry.Details[aName] = entry.Details[aName]?.Trim();
 				}
 			}
@@ -127,13 +123,13 @@ namespace Logger_VS2010
 			{
 				throw new System.ArgumentNullException("input");
 			}
-			StringBuilder aHelper = new StringBuilder(input);
+			StringBuilder aBuilder = new StringBuilder(input);
 			// The & must be replaced first. Otherwise the & in "&lt;" would be escaped again and
 			// come out as "&amp;lt;".
-			aHelper.Replace("&", "&amp;");
-			aHelper.Replace("<", "&lt;");
-			aHelper.Replace(">", "&gt;");
-			return aHelper.ToString();
+			aBuilder.Replace("&", "&amp;");
+			aBuilder.Replace("<", "&lt;");
+			aBuilder.Replace(">", "&gt;");
+			return aBuilder.ToString();
 		}
 	}
 }
