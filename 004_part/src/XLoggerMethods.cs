@@ -35,7 +35,7 @@ public class XLoggerMethods
                 // The file name must be set before CurrentLogFilePath is read below, since that
                 // path is built from it.
                 CurrentFileName = DateTime.Now.ToString("yyyy-MM-dd") + ".xlog";
-                // Clear prevoiusly registered listeners
+                // Clear previously registered listeners
                 Logger_VS2010.Logger.Listeners.Clear();
 
                 // Enables/disables logging
@@ -82,10 +82,8 @@ public class XLoggerMethods
             string CurrentLogFile = GetLastFile();
             System.Data.DataView nodeView = new System.Data.DataView();
             LoggerDatabase db = new LoggerDatabase();
-            db.DataSetName = "LoggerDatabase";
             db.Locale = new System.Globalization.CultureInfo("en-US");
             nodeView.Table = db.Entry;
-            db.Clear();
             if (!File.Exists(CurrentLogFile))
                 return 1;
             db.ReadXml(CurrentLogFile);
@@ -95,7 +93,7 @@ public class XLoggerMethods
                 if (last == null || (int)r.Row["Id"] > (int)last.Row["Id"])
                     last = r;
             }
-            return int.Parse(last.Row["Id"].ToString()) + 1;
+            return (int)last.Row["Id"] + 1;
         }
         catch { }
         return -1;
@@ -217,7 +215,7 @@ public class XLoggerMethods
                     Directory.CreateDirectory(path);
                 }
 
-                return Path.Combine(path, "");
+                return path;
 
             }
             catch
@@ -583,9 +581,8 @@ public class XLoggerMethods
             }
             // Entries logged through this overload always carry Id 0, so OpenLogError cannot
             // retrieve them by number.
-            int id = 0;
             InitializeLogger();
-            lock (mLock) Logger.WriteError(ex, id, LoggerDomain.WEB);
+            lock (mLock) Logger.WriteError(ex, 0, LoggerDomain.WEB);
         }
 
         catch (Exception ex1)

@@ -22,13 +22,9 @@ public class XLoggerViewer
             foreach (string logFile in lst)
             {
                 System.Data.DataView nodeView = new System.Data.DataView();
-                System.Data.DataView detailsView = new System.Data.DataView();
                 LoggerDatabase db = new LoggerDatabase();
-                db.DataSetName = "LoggerDatabase";
                 db.Locale = new System.Globalization.CultureInfo("en-US");
                 nodeView.Table = db.Entry;
-                detailsView.Table = db.Detail;
-                db.Clear();
                 db.ReadXml(logFile);
                 // Only the first entry of each file is examined: if its Id is not above the
                 // target, this file is taken as the one holding the incident and the outer loop
@@ -43,7 +39,6 @@ public class XLoggerViewer
                     break;
                 }
 
-                int i = 0;
                 if (found)
                 {
                     foreach (LoggerDatabase.EntryRow row in nodeView.Table.Rows)
@@ -51,10 +46,9 @@ public class XLoggerViewer
                         if (row.Id == id)
                         {
                             // The entry's first detail row, or null when it has none.
-                            result.Add(nodeView.Table.Rows[i], row.GetChildRows("Entry_Detail").FirstOrDefault());
+                            result.Add(row, row.GetChildRows("Entry_Detail").FirstOrDefault());
                             break;
                         }
-                        i++;
                     }
                     break;
                 }
@@ -78,16 +72,12 @@ public class XLoggerViewer
     public static  SortedList OpenFile(string filename,EnumErrorsColumns sortType, EnumSortOrder sortOrder)
     {
             System.Data.DataView nodeView = new System.Data.DataView();
-            System.Data.DataView detailsView = new System.Data.DataView();
             LoggerDatabase db = new LoggerDatabase();
-            db.DataSetName = "LoggerDatabase";
             db.Locale = new System.Globalization.CultureInfo("en-US");
             nodeView.Table = db.Entry;
-            detailsView.Table = db.Detail;
 
             if (!System.IO.File.Exists(filename))
                 return null;
-            db.Clear();
             db.ReadXml(filename);
             SortedList errorsList = new SortedList(new ErrorGridRowComparer(sortType, sortOrder));
             for (int i = 0; i < nodeView.Table.Rows.Count; i++)
@@ -131,7 +121,7 @@ public class ErrorGridRowComparer : IComparer
                 ret = rowX.Id.CompareTo(rowY.Id);
                 break;
             case EnumErrorsColumns.Type:
-                ret = rowX.Type.ToString().CompareTo(rowY.Type.ToString());
+                ret = rowX.Type.CompareTo(rowY.Type);
 
                 // Equal values are reported as greater so rows with the same value can coexist in
                 // the list; Id is exempt because equal Ids mean a true duplicate.
@@ -141,7 +131,7 @@ public class ErrorGridRowComparer : IComparer
                 }
                 break;
             case EnumErrorsColumns.Message:
-                ret = rowX.Message.ToString().CompareTo(rowY.Message.ToString());
+                ret = rowX.Message.CompareTo(rowY.Message);
 
                 if (ret == 0)
                 {
@@ -157,7 +147,7 @@ public class ErrorGridRowComparer : IComparer
                 }
                 break;
             case EnumErrorsColumns.SourceMethod:
-                ret = rowX.SourceMethod.ToString().CompareTo(rowY.SourceMethod.ToString());
+                ret = rowX.SourceMethod.CompareTo(rowY.SourceMethod);
 
                 if (ret == 0)
                 {
