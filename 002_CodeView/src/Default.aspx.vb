@@ -3,7 +3,6 @@ Imports DocsServer_API.API.Common
 
 
 Imports System.Web.UI
-Imports System.Web.UI.WebControls
 Imports System.Web
 
 
@@ -19,15 +18,11 @@ Public Class _Default
         If String.IsNullOrEmpty(fields(0)) Then Exit Sub
         Dim lastPart = fields.Last.Split("&")
 
-        Dim firstPart = lastPart.First
-
-        Dim firstQuery = firstPart.ToLower.Split("?")
-
         Dim cabinet = API.service_Cabinet_Get(2)
         Dim vals(cabinet.Fields.Length - 1) As String
         Dim sName = ""
         For Each Part In lastPart
-            Dim current = New With {.pair = Part.Split("=")}
+            Dim pair = Part.Split("=")
 
 
             If Not String.IsNullOrEmpty(sName) Then
@@ -37,9 +32,9 @@ Public Class _Default
 
             End If
 
-            For Each fld In cabinet.Fields.Where(Function(x) current.pair.Length > 1 AndAlso x.Description.ToLower() = current.pair(0).ToLower)
-                vals(fld.FieldIndex) = current.pair(1)
-                sName += current.pair(1)
+            For Each fld In cabinet.Fields.Where(Function(x) pair.Length > 1 AndAlso x.Description.ToLower() = pair(0).ToLower)
+                vals(fld.FieldIndex) = pair(1)
+                sName += pair(1)
             Next
 
 
@@ -47,11 +42,7 @@ Public Class _Default
         Dim fileBase64 = API.service_IndexAsPdf_Get(cabinet.Id, vals, False)
 
 
-        Dim sdate = String.Format("{0:yyyyMMddhhmmss}.PDF", Now())
-
         If fileBase64 IsNot Nothing Then Me.ContentType = "application/pdf"
-
-        Dim absUrl = Request.Url.ToString().Replace(Request.RawUrl, "")
 
         If Not fileBase64 Is Nothing Then
             Dim fileinbytes As Byte() = Convert.FromBase64String(fileBase64)
