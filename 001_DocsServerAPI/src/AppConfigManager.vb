@@ -4,7 +4,7 @@ Public Class AppConfigManager
 
 #Region "Service Paths"
     Private Const mManagementServicePath As String = "{0}Services/ManagementService.svc"
-    Private Const mInformantionServicePath As String = "{0}Services/InformationService.svc"
+    Private Const mInformationServicePath As String = "{0}Services/InformationService.svc"
     Private Const mActionServicePath As String = "{0}Services/ActionService.svc"
     Private Const mRemoteMoverServicePath As String = "{0}Services/RemoteMoverService.svc"
     Private Const mTokenServicePath As String = "{0}Services/TokenService.svc"
@@ -64,7 +64,7 @@ Public Class AppConfigManager
 
     Public Shared ReadOnly Property InformationServicePath As String
         Get
-            Return String.Format(mInformantionServicePath, SubFolder)
+            Return String.Format(mInformationServicePath, SubFolder)
         End Get
     End Property
 

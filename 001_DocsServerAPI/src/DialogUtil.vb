@@ -56,7 +56,7 @@ Public Class DialogUtil
     End Function
 
     Public Shared Function ShowWarningOK(ByVal text As String) As MsgBoxResult
-        Dim result As MsgBoxResult = MsgBox(text, MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, Title)
+        Dim result As MsgBoxResult = MsgBox(text, MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2, Title)
         Repaint()
         Return result
     End Function
@@ -64,7 +64,7 @@ Public Class DialogUtil
     Public Shared Function ShowWarningYesNo(ByVal text As String) As Boolean
         Dim result As Boolean
         ' DefaultButton2 makes No the default, so pressing Enter returns False.
-        If MsgBox(text, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, Title) = MsgBoxResult.Yes Then
+        If MsgBox(text, MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2, Title) = MsgBoxResult.Yes Then
             result = True
         Else
             result = False
@@ -91,7 +91,7 @@ Public Class DialogUtil
     End Function
 
     Public Shared Function ShowQuestionYesNoCancel(ByVal text As String) As MsgBoxResult
-        Dim result As MsgBoxResult = MsgBox(text, MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, Title)
+        Dim result As MsgBoxResult = MsgBox(text, MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, Title)
         Repaint()
         Return result
     End Function

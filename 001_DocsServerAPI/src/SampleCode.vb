@@ -16,13 +16,13 @@ Public Class SampleCode
     '--- and initiate all requested services locally with listenters on the available port
     '--- This is used to facilting a synchronized process of firing events in local processes
     Private Sub Example_InitiateServers()
-        Dim serverAddres = "localhost:1263"
+        Dim serverAddress = "localhost:1263"
         Dim username = "user"
         Dim password = "pass"
-        Dim isPublic = False
+        Dim useWindows = False
         ' The credentials are passed as given, and eNumServices.All asks for every service to be
         ' started.
-        DSAPI.InitServices(serverAddres, username, password, isPublic, DSAPI.eNumServices.All, 400)
+        DSAPI.InitServices(serverAddress, username, password, useWindows, DSAPI.eNumServices.All, 400)
 
     End Sub
 
@@ -281,12 +281,12 @@ Public Class SampleCode
         vals.Add("value1")
         vals.Add("value2")
 
-        Dim indexById = DSAPI.service_Index_Find(10000, vals.ToArray)
+        Dim foundIndex = DSAPI.service_Index_Find(10000, vals.ToArray)
 
-        If (indexById IsNot Nothing) Then
+        If (foundIndex IsNot Nothing) Then
 
             ' Kept in a separate variable because the index itself is deleted further down.
-            Dim indexId = indexById.Id
+            Dim indexId = foundIndex.Id
             '---Get an IndexAsPdf
             DSAPI.service_IndexAsPdf_Get(10000, vals.ToArray, True)
 
@@ -300,7 +300,7 @@ Public Class SampleCode
             ' This replaces the result for 10001; only the lookup in 10000 is kept.
             indexInCabinet = DSAPI.manage_IndexInCabinet_Find(10000, indexId)
 
-            Dim deleteResult = DSAPI.service_Index_Delete(indexById.Id)
+            Dim deleteResult = DSAPI.service_Index_Delete(foundIndex.Id)
 
             ' Audits are searched only when the delete reports success.
             If (deleteResult) Then
@@ -386,14 +386,14 @@ Public Class SampleCode
 
 #Region "Service: Example Cabinet"
     Private Sub Example_ServiceCabinet()
-        Dim cabinet As New List(Of DocsServer_API.InformationService.Project)
-        Dim cabinetCollection = New DocsServer_API.InformationService.Project()
+        Dim cabinets As New List(Of DocsServer_API.InformationService.Project)
+        Dim cabinet = New DocsServer_API.InformationService.Project()
         Dim cab = 10000
-        cabinet.AddRange(DSAPI.service_Cabinets_Get())
-        cabinetCollection = DSAPI.service_Cabinet_Get(cab)
+        cabinets.AddRange(DSAPI.service_Cabinets_Get())
+        cabinet = DSAPI.service_Cabinet_Get(cab)
         ' Nothing covers both a missing cabinet and one the user cannot see; the two cases are not
         ' told apart here.
-        If (cabinetCollection Is Nothing) Then
+        If (cabinet Is Nothing) Then
             Console.WriteLine("The cabinet doesn't exists or you do not have permission")
 
         End If
@@ -601,23 +601,23 @@ Public Class SampleCode
     ''' Same update-or-create-then-delete pattern, with document type 5 deleted.
     ''' </summary>
     Private Sub Example_DocumentType()
-        Dim docTyeArray As New List(Of DocsServer_API.ManagementService.DocumentType)
-        Dim docTyep As DocsServer_API.ManagementService.DocumentType
+        Dim docTypeArray As New List(Of DocsServer_API.ManagementService.DocumentType)
+        Dim docType As DocsServer_API.ManagementService.DocumentType
         Dim docTypeId = 5
-        docTyeArray.AddRange(DSAPI.manage_DocumentTypes_Get())
-        If (docTyeArray.Count > 0) Then
-            docTyep = docTyeArray(0)
-            docTyep.Name = "Updated DocumentType"
-            Dim returnCode = DSAPI.manage_DocumentType_Save(docTyep)
+        docTypeArray.AddRange(DSAPI.manage_DocumentTypes_Get())
+        If (docTypeArray.Count > 0) Then
+            docType = docTypeArray(0)
+            docType.Name = "Updated DocumentType"
+            Dim returnCode = DSAPI.manage_DocumentType_Save(docType)
             If (returnCode = 0) Then
                 Console.WriteLine("The DocumentType was updated successfully")
             End If
         Else
-            '--- Create new docTyep
-            docTyep = New DocsServer_API.ManagementService.DocumentType()
-            docTyep.Id = -1
-            docTyep.Name = "New DocumentType"
-            Dim returnCode = DSAPI.manage_DocumentType_Save(docTyep)
+            '--- Create new docType
+            docType = New DocsServer_API.ManagementService.DocumentType()
+            docType.Id = -1
+            docType.Name = "New DocumentType"
+            Dim returnCode = DSAPI.manage_DocumentType_Save(docType)
             If (returnCode = 0) Then
                 Console.WriteLine("The DocumentType was saved successfully")
             End If
@@ -865,7 +865,7 @@ Public Class SampleCode
 
         Dim image1 As New InformationService.Image
         Dim image2 As New InformationService.Image
-        Dim auditType As Integer
+        Dim auditId As Integer
         Dim auditArray = New List(Of ManagementService.ImageAudit)
 
         '--- Importing an Image
@@ -906,7 +906,7 @@ Public Class SampleCode
         Next
 
         '--- Performin Audit on an image
-        If (service_ImageAudit_Perform(cabinetId, image1.Id, InformationService.ImageAuditType.Export, auditType)) Then
+        If (service_ImageAudit_Perform(cabinetId, image1.Id, InformationService.ImageAuditType.Export, auditId)) Then
             Console.WriteLine("The Audit was perfromed successfully")
 
         End If
@@ -916,8 +916,8 @@ Public Class SampleCode
 #Region "Getting an image"
     Private Sub Example_GetImage()
 
-        Dim indedId = 1
-        Dim index = service_Index_Get(indedId)
+        Dim indexId = 1
+        Dim index = service_Index_Get(indexId)
         Dim imageArray = New List(Of InformationService.Image)
         ' If the index is Nothing, or its Images is Nothing, this line throws.
         imageArray.AddRange(index.Images)
@@ -931,15 +931,15 @@ Public Class SampleCode
 #End Region
 
     Private Sub ExampleIndex()
-        Dim maxResult = 10000
+        Dim cabinetId = 10000
         Dim listOfValues As New List(Of String)
         listOfValues.Add("value1")
         listOfValues.Add("value2")
-        service_Index_Find(maxResult, listOfValues.ToArray)
+        service_Index_Find(cabinetId, listOfValues.ToArray)
     End Sub
 
     Private Sub ExampleIndexes()
-        Dim maxResult = 10000
+        Dim cabinetId = 10000
 
         '--- Add to list()
         Dim listOfValues As New List(Of String)
@@ -948,7 +948,7 @@ Public Class SampleCode
 
         ' This is the plural form of the search in ExampleIndex, with an extra Boolean argument
         ' set to True.
-        service_Indexes_Find(maxResult, listOfValues.ToArray, True)
+        service_Indexes_Find(cabinetId, listOfValues.ToArray, True)
     End Sub
 
     '--- Create a new Index or Update a Index
