@@ -164,4 +164,15 @@ Namespace ActionService
         Success = 7
     End Enum
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="IActionService.eNumExplode", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
+    Public Enum IActionServiceeNumExplode
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Success = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Failed = 1
+    End Enum
+    
 End Namespace

@@ -64,6 +64,20 @@ Namespace ActionService
     End Class
     
     ''' <summary>
+    ''' Intermediate contract between BusinessObject and BusinessObjectWithIdOfImageanyTypeoUHnjZHu;
+    ''' it adds no members. The contract Name encodes the server's type arguments and must match.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="BusinessObjectOfImageanyTypeoUHnjZHu", [Namespace]:="http://schemas.datacontract.org/2004/07/BusinessObjects"),  _
+     System.SerializableAttribute(),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DocsServer_API.ActionService.BusinessObjectWithIdOfImageanyTypeoUHnjZHu)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(DocsServer_API.ActionService.Image))>  _
+    Public Class BusinessObjectOfImageanyTypeoUHnjZHu
+        Inherits Global.DocsServer_API.ActionService.BusinessObject
+    End Class
+    
+    ''' <summary>
     ''' Intermediate contract that adds the required integer mId. The contract Name encodes the
     ''' server's type arguments and must match exactly, or messages will not bind to this type.
     ''' </summary>

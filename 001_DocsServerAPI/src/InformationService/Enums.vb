@@ -120,4 +120,113 @@ Namespace InformationService
         Time = 16
     End Enum
     
+    ''' <summary>
+    ''' Mirrors the server's SpoolFileStatus in the DocumentServer.Information namespace. Name and
+    ''' Namespace must match the server exactly, or received values will not map to this type. Edits
+    ''' are lost when the service reference is regenerated.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="SpoolFileStatus", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer.Information")>  _
+    Public Enum SpoolFileStatus
+        
+        ''' <summary>
+        ''' EnumMember has no Value set, so each member travels by its name, not its number.
+        ''' Renaming a member breaks exchange with the server, and a received name with no member
+        ''' here fails deserialization.
+        ''' </summary>
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        None = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Stored = 1
+        
+        ''' <summary>
+        ''' The spelling ProcessingSucceded is the value on the wire and has to match the server as
+        ''' written.
+        ''' </summary>
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        ProcessingSucceded = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        ProcessingFailed = 3
+    End Enum
+    
+    ''' <summary>
+    ''' Same contract name as SpoolFileStatus but in the DocumentServer namespace, so the serializer
+    ''' treats it as a separate type. The 1 suffix keeps the two apart in VB, and a value of one
+    ''' cannot be read as the other.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="SpoolFileStatus", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
+    Public Enum SpoolFileStatus1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        None = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Stored = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        ProcessingSucceded = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        ProcessingFailed = 3
+    End Enum
+    
+    ''' <summary>
+    ''' State of a ValidateQueue request, as ValidateExternalData answers it.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="EnumStatus", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
+    Public Enum EnumStatus
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        None = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Pending = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Processing = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Completed = 3
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Failed = 4
+    End Enum
+    
+    ''' <summary>
+    ''' The audit that PerformImageAudit records for an image.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="ImageAuditType", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer.Business")>  _
+    Public Enum ImageAuditType
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        None = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        View = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Import = 2
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Delete = 3
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Move = 4
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Copy = 5
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Export = 6
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        Print = 7
+        
+    End Enum
+    
 End Namespace

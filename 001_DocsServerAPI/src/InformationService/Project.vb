@@ -945,4 +945,143 @@ Namespace InformationService
         End Sub
     End Class
     
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="tblProjectTemplate", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer"),  _
+     System.SerializableAttribute()>  _
+    Public Class tblProjectTemplate
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+        
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private DocumentTypeIdField As Integer
+        
+        ''' <summary>
+        ''' HasChanges is a DataMember, so its value is sent with the record rather than staying on
+        ''' the client.
+        ''' </summary>
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private HasChangesField As Boolean
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private IdField As Integer
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private ProjectIdField As Integer
+        
+        ''' <summary>
+        ''' A missing TemplateImage element leaves this field as Nothing, not an empty array.
+        ''' </summary>
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private TemplateImageField() As Byte
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private TitleField As String
+        
+        <Global.System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property DocumentTypeId() As Integer
+            Get
+                Return Me.DocumentTypeIdField
+            End Get
+            Set
+                If (Me.DocumentTypeIdField.Equals(value) <> true) Then
+                    Me.DocumentTypeIdField = value
+                    Me.RaisePropertyChanged("DocumentTypeId")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property HasChanges() As Boolean
+            Get
+                Return Me.HasChangesField
+            End Get
+            Set
+                If (Me.HasChangesField.Equals(value) <> true) Then
+                    Me.HasChangesField = value
+                    Me.RaisePropertyChanged("HasChanges")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Id() As Integer
+            Get
+                Return Me.IdField
+            End Get
+            Set
+                If (Me.IdField.Equals(value) <> true) Then
+                    Me.IdField = value
+                    Me.RaisePropertyChanged("Id")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property ProjectId() As Integer
+            Get
+                Return Me.ProjectIdField
+            End Get
+            Set
+                If (Me.ProjectIdField.Equals(value) <> true) Then
+                    Me.ProjectIdField = value
+                    Me.RaisePropertyChanged("ProjectId")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property TemplateImage() As Byte()
+            Get
+                Return Me.TemplateImageField
+            End Get
+            Set
+                ' Same reference rule as for strings: writing new bytes into the existing
+                ' TemplateImage array raises nothing, while assigning a copy with identical bytes
+                ' does raise.
+                If (Object.ReferenceEquals(Me.TemplateImageField, value) <> true) Then
+                    Me.TemplateImageField = value
+                    Me.RaisePropertyChanged("TemplateImage")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Title() As String
+            Get
+                Return Me.TitleField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.TitleField, value) <> true) Then
+                    Me.TitleField = value
+                    Me.RaisePropertyChanged("Title")
+                End If
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' Same local copy of the handler as in ServerExternalTableWrapper, for the same
+            ' reason.
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
 End Namespace

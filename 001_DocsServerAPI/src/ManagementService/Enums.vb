@@ -2,63 +2,6 @@ Option Strict On
 Option Explicit On
 
 
-Namespace InformationService
-    
-    ''' <summary>
-    ''' Mirrors the server's SpoolFileStatus in the DocumentServer.Information namespace. Name and
-    ''' Namespace must match the server exactly, or received values will not map to this type. Edits
-    ''' are lost when the service reference is regenerated.
-    ''' </summary>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="SpoolFileStatus", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer.Information")>  _
-    Public Enum SpoolFileStatus
-        
-        ''' <summary>
-        ''' EnumMember has no Value set, so each member travels by its name, not its number.
-        ''' Renaming a member breaks exchange with the server, and a received name with no member
-        ''' here fails deserialization.
-        ''' </summary>
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        None = 0
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        Stored = 1
-        
-        ''' <summary>
-        ''' The spelling ProcessingSucceded is the value on the wire and has to match the server as
-        ''' written.
-        ''' </summary>
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        ProcessingSucceded = 2
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        ProcessingFailed = 3
-    End Enum
-    
-    ''' <summary>
-    ''' Same contract name as SpoolFileStatus but in the DocumentServer namespace, so the serializer
-    ''' treats it as a separate type. The 1 suffix keeps the two apart in VB, and a value of one
-    ''' cannot be read as the other.
-    ''' </summary>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="SpoolFileStatus", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
-    Public Enum SpoolFileStatus1
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        None = 0
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        Stored = 1
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        ProcessingSucceded = 2
-        
-        <System.Runtime.Serialization.EnumMemberAttribute()>  _
-        ProcessingFailed = 3
-    End Enum
-    
-End Namespace
-
 Namespace ManagementService
     
     ''' <summary>
@@ -151,10 +94,6 @@ Namespace ManagementService
         Time = 16
     End Enum
     
-End Namespace
-
-Namespace ManagementService
-    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.Runtime.Serialization.DataContractAttribute(Name:="EnumIndexAuditType", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer.Business")>  _
     Public Enum EnumIndexAuditType
@@ -211,6 +150,37 @@ Namespace ManagementService
         
         <System.Runtime.Serialization.EnumMemberAttribute()>  _
         Undelete = 10
+    End Enum
+    
+    ''' <summary>
+    ''' What UndeleteIndexAudit restores besides the index itself. Members are sent by name.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="UndeleteIndexAuditOption", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
+    Public Enum UndeleteIndexAuditOption
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        RestoreJustIndex = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        RestoreIndexWithAllImages = 1
+    End Enum
+    
+    ''' <summary>
+    ''' How UndeleteImageAuditWithOption restores an image whose index may be deleted too.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="UndeleteImageAuditOption", [Namespace]:="http://schemas.datacontract.org/2004/07/DocumentServer")>  _
+    Public Enum UndeleteImageAuditOption
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        RestoreJustImage = 0
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        RestoreIndexWithImage = 1
+        
+        <System.Runtime.Serialization.EnumMemberAttribute()>  _
+        RestoreIndexWithAllImages = 2
     End Enum
     
 End Namespace
